@@ -6,10 +6,10 @@ Public Module DefineGlobals
     '--------- Designer Text ----------
     Public isokay As String
     '---------- ListBox Favorites ---------
-    Public favs1 As String
     ''' <summary>
     ''' Unassigned slots stay Nothing.
     ''' </summary>
+    Public favs1 As String
     Public favs2 As String
     Public favs3 As String
     Public favs4 As String
